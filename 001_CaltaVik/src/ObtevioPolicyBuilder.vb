@@ -161,4 +161,12 @@ Public Class ObtevioPolicyBuilder
         End If
     End Function
 
+    Private Function IsObtevioUtlemondasiBiztositas(ByVal ins_insprod_UniId As Integer) As Boolean
+        If nu3insuranceproduct.Select("insprod_UniId = " & ins_insprod_UniId).Length > 0 Then
+            Return CBool(nu3insuranceproduct.Select("insprod_UniId = " & ins_insprod_UniId)(0).Item("insprod_Cancellation"))
+        Else
+            Return False
+        End If
+    End Function
+
 End Class

@@ -63,10 +63,10 @@ Public Class Properties
             ' only process if it is a setting line
             If Not (Line.StartsWith("#")) AndAlso Line.IndexOf("=") >= 0 Then
                 ' split between key/value 
-                PropertyName = Line.Split(New String() {"="}, StringSplitOptions.TrimEntries)(0)
+                PropertyName = Line.Split(New String() {"="}, StringSplitOptions.None)(0).Trim()
                 ' Only the text between the first and second "=" is kept as the value. A repeated
                 ' name is not replaced: NameValueCollection joins its values with commas.
-                PropertyValue = Line.Split(New String() {"="}, StringSplitOptions.TrimEntries)(1)
+                PropertyValue = Line.Split(New String() {"="}, StringSplitOptions.None)(1).Trim()
                 PropertyName = PropertyName.Trim(" ")
                 PropertyName = PropertyName.Trim(vbTab)
                 ' add the item to our collection
