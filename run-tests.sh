@@ -1,5 +1,12 @@
 #!/usr/bin/env bash
-# Builds every part and runs every test.
+# Builds every part and runs every test, with the stand-ins in stubs/ running on local ports.
 set -euo pipefail
 cd "$(dirname "$0")"
+work=$(mktemp -d)
+trap 'kill $(jobs -p) 2>/dev/null || true; rm -rf "$work"' EXIT
+
+python3 stubs/sqlserver/tds_server.py 14330 "$work/test.db" sql/schema.sql tests/rows.sql &
+export BACKEND_TEST_DB="Server=127.0.0.1,14330;User ID=test;Password=test;Encrypt=False"
+for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
+
 dotnet test Backend.slnx

@@ -1,0 +1,21 @@
+-- Rows to try and test the back office with: one center and what it needs.
+INSERT INTO istTravelAgency (trag_Name, trag_UID, trag_SysActive) VALUES ('Napfeny Utazas', 'NAP', 1);
+INSERT INTO istTravelAgency (trag_Name, trag_UID, trag_SysActive) VALUES ('Partner Iroda', 'PAR', 1);
+INSERT INTO istClient (client_Name, client_trag_UniId, client_Organizer, client_Reseller, client_SysActive) VALUES ('Napfeny Utazas', 1, 1, 1, 1);
+INSERT INTO istClient (client_Name, client_trag_UniId, client_Organizer, client_Reseller, client_SysActive) VALUES ('Partner Iroda', 2, 0, 1, 1);
+INSERT INTO istUser (user_Name, user_office_TechId, user_SysActive) VALUES ('webimport', 3, 1);
+INSERT INTO istCenter (center_Name, center_trag_UniId, center_ImportUser_TechId, center_IndividualCatalogCode, center_InsuranceSending, center_SysActive) VALUES ('Kozpont', 1, 1, 'EGY', 1, 1);
+INSERT INTO istCenterSettings (center_AdvancementPercent, center_AdvancementDateDifference, center_GeneralProfit) VALUES (30, 45, 12.5);
+INSERT INTO istCenterInsuranceSending (center_ObtevioID, center_ObtevioWSUsername, center_ObtevioWSPassword, center_ObtevioWSIsTest, center_ObtevioWSClientCode) VALUES ('ALK-77', 'irodauser', 'jelszo', 1, 'P-12');
+INSERT INTO istCurrency (curr_Name, curr_SysActive) VALUES ('HUF', 1);
+INSERT INTO istCurrency (curr_Name, curr_SysActive) VALUES ('EUR', 1);
+INSERT INTO istCurrency (curr_Name, curr_SysActive) VALUES ('USD', 1);
+INSERT INTO istCountry (country_Code, country_NameHun, country_SysActive) VALUES ('HU', 'Magyarország', 1);
+INSERT INTO istCountry (country_Code, country_NameHun, country_SysActive) VALUES ('GR', 'Görögország', 1);
+INSERT INTO istCountry (country_Code, country_NameHun, country_SysActive) VALUES ('EG', 'Egyiptom', 1);
+INSERT INTO istProgram (prog_Name, prog_Code, prog_country_UniId, prog_SysActive) VALUES ('Kréta nyaralás', 'KRE', 2, 1);
+INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Name, posnumop_Number) VALUES (1, 'Szervező', 1);
+INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Name, posnumop_Number) VALUES (3, 'Program', 2);
+INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Name, posnumop_Number) VALUES (4, 'Indulás', 3);
+INSERT INTO istInsuranceProduct (insprod_insco_TechId, insprod_Name, insprod_DeliveryCode, insprod_Cancellation) VALUES (46, 'Utasbiztosítás', 11, 0);
+INSERT INTO istInsuranceProduct (insprod_insco_TechId, insprod_Name, insprod_DeliveryCode, insprod_Cancellation) VALUES (46, 'Útlemondási biztosítás', 21, 1);
