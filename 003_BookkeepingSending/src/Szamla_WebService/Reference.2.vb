@@ -1879,4 +1879,93 @@ Namespace Szamla_WebService
             End Set
         End Property
     End Class
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TInsertBizonylatResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TBizonylatSztornoResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TGetBizonylatCsatolmanyokResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TGetVevoiBizonylatFejekResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TGetSzallitoiBizonylatFejekResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TGetBankBizonylatFejekResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TGetPenztarBizonylatFejekResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Szamla"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TGetNyitottListaResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:L3sInterfaceSOAPServer_Common"),  _
+     System.SerializableAttribute()>  _
+    Partial Public Class TIDkResponse
+        Inherits [BookkeepingSending].Szamla_WebService.TMultiResponse
+    End Class
 End Namespace

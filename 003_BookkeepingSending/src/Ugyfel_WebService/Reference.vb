@@ -1840,4 +1840,91 @@ Namespace Ugyfel_WebService
         End Property
     End Class
     
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:L3sInterfaceSOAPServer_Common"),  _
+     System.Serializable(),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TIDkResponse)),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TGetUgyfelcsoportokResponse)),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TGetUgyfelekResponse)),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TGetUgyfelCimekResponse)),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TUgyf_IDGySorIDkResponse)),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TGetUgyfelBankokResponse)),  _
+     System.Xml.Serialization.SoapIncludeAttribute(GetType(TUgyfelOsszevonasResponse))>  _
+    Public Class TMultiResponse
+        Inherits TBaseResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:L3sInterfaceSOAPServer_Common"),  _
+     System.Serializable()>  _
+    Public Class TIDkResponse
+        Inherits TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Ugyfel"),  _
+     System.Serializable()>  _
+    Public Class TGetUgyfelcsoportokResponse
+        Inherits TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Ugyfel"),  _
+     System.Serializable()>  _
+    Public Class TGetUgyfelekResponse
+        Inherits TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Ugyfel"),  _
+     System.Serializable()>  _
+    Public Class TGetUgyfelCimekResponse
+        Inherits TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Ugyfel"),  _
+     System.Serializable()>  _
+    Public Class TUgyf_IDGySorIDkResponse
+        Inherits TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Ugyfel"),  _
+     System.Serializable()>  _
+    Public Class TGetUgyfelBankokResponse
+        Inherits TMultiResponse
+    End Class
+    
+    ''''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.7.2114.0"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.SoapTypeAttribute([Namespace]:="urn:Remotable_Ugyfel"),  _
+     System.Serializable()>  _
+    Public Class TUgyfelOsszevonasResponse
+        Inherits TMultiResponse
+    End Class
+    
 End Namespace
