@@ -9,4 +9,5 @@ python3 stubs/sqlserver/tds_server.py 14330 "$work/test.db" sql/schema.sql tests
 export BACKEND_TEST_DB="Server=127.0.0.1,14330;User ID=test;Password=test;Encrypt=False"
 for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
 
+export MONO_EVENTLOG_TYPE="local:$work/eventlog"
 dotnet test Backend.slnx
