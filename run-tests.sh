@@ -10,4 +10,4 @@ export BACKEND_TEST_DB="Server=127.0.0.1,14330;User ID=test;Password=test;Encryp
 for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
 
 export MONO_EVENTLOG_TYPE="local:$work/eventlog"
-dotnet test Backend.slnx
+xvfb-run -a dotnet test Backend.slnx

@@ -89,7 +89,6 @@ Partial Class Manager
         '
         'sc
         '
-        Me.sc.ServiceName = "IserverService"
         '
         'ImageList1
         '

@@ -254,7 +254,12 @@ Public Class Manager
     Private Sub Init()
         Try
             If Me.m_ServiceSettings Is Nothing Then Return
-            Me.sc.ServiceName = Me.m_ServiceSettings.ServiceName
+            Try
+                Me.sc.ServiceName = Me.m_ServiceSettings.ServiceName
+            Catch ex As NotImplementedException
+                ' Without a service control manager (Mono) the controller keeps the name but cannot
+                ' close its handle; the state timer then reports that it cannot connect.
+            End Try
             Me.pnlServiceName.Text = Me.sc.ServiceName
             Me.EventLog1 = New System.Diagnostics.EventLog
             Me.EventLog1.BeginInit()
