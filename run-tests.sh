@@ -6,8 +6,13 @@ work=$(mktemp -d)
 trap 'kill $(jobs -p) 2>/dev/null || true; rm -rf "$work"' EXIT
 
 python3 stubs/sqlserver/tds_server.py 14330 "$work/test.db" sql/schema.sql tests/rows.sql &
+mkdir "$work/web"
+python3 stubs/website/website.py 14331 "$work/web" &
 export BACKEND_TEST_DB="Server=127.0.0.1,14330;User ID=test;Password=test;Encrypt=False"
-for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/14330) 2>/dev/null && break; sleep 0.2; done
+export BACKEND_TEST_WEB="http://127.0.0.1:14331"
+for port in 14330 14331; do
+  for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
+done
 
 export MONO_EVENTLOG_TYPE="local:$work/eventlog"
 xvfb-run -a dotnet test Backend.slnx

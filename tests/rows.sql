@@ -19,3 +19,5 @@ INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Name, posnumop_Num
 INSERT INTO istPositionNumberOption (posnumop_UniId, posnumop_Name, posnumop_Number) VALUES (4, 'Indulás', 3);
 INSERT INTO istInsuranceProduct (insprod_insco_TechId, insprod_Name, insprod_DeliveryCode, insprod_Cancellation) VALUES (46, 'Utasbiztosítás', 11, 0);
 INSERT INTO istInsuranceProduct (insprod_insco_TechId, insprod_Name, insprod_DeliveryCode, insprod_Cancellation) VALUES (46, 'Útlemondási biztosítás', 21, 1);
+INSERT INTO istCashRegister (cashreg_Name, cashreg_curr_UniId, cashreg_Web, cashreg_InOut) VALUES ('Webes pénztár HUF', 1, 1, 1);
+INSERT INTO istCashRegister (cashreg_Name, cashreg_curr_UniId, cashreg_Web, cashreg_InOut) VALUES ('Webes pénztár EUR', 2, 1, 1);

@@ -69,6 +69,7 @@ namespace ReservationInterface
                 false, ((System.Byte)(12)), ((System.Byte)(2)), "cashrec_PriceSum", DataRowVersion.Current, null));
             DataAdapter.InsertCommand.Parameters.Add(new SqlParameter("@cashrec_BankReceiptNumber", SqlDbType.NVarChar, 50, "cashrec_BankReceiptNumber"));
             DataAdapter.InsertCommand.Parameters.Add(new SqlParameter("@cashrec_BankReceiptDate", SqlDbType.DateTime, 4, "cashrec_BankReceiptDate"));
+            DataAdapter.InsertCommand.Parameters.Add(new SqlParameter("@cashrec_WebCashReceiptId", SqlDbType.NVarChar, 50, "cashrec_WebCashReceiptId"));
 
 
             FilterDataAdapter.SelectCommand = new SqlCommand();

@@ -1,0 +1,15 @@
+namespace ReservationInterface
+{
+    /// <summary>
+    /// What the import logs; each value is the event id written to the log table.
+    /// </summary>
+    public enum ReservationInterfaceEventType
+    {
+        NewReservationFromWebIntecgration = 301,
+        ModifyReservationFromWebIntecgration = 302,
+        ReservationError = 303,
+        CashReceiptImportSuccess = 311,
+        CashReceiptImportError = 312,
+        CashReceiptExportSuccess = 313
+    }
+}
