@@ -8,9 +8,10 @@ trap 'kill $(jobs -p) 2>/dev/null || true; rm -rf "$work"' EXIT
 python3 stubs/sqlserver/tds_server.py 14330 "$work/test.db" sql/schema.sql tests/rows.sql &
 mkdir "$work/web"
 python3 stubs/website/website.py 14331 "$work/web" &
+python3 stubs/insurer/insurer.py 14332 &
 export BACKEND_TEST_DB="Server=127.0.0.1,14330;User ID=test;Password=test;Encrypt=False"
 export BACKEND_TEST_WEB="http://127.0.0.1:14331"
-for port in 14330 14331; do
+for port in 14330 14331 14332; do
   for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
 done
 

@@ -429,3 +429,55 @@ BEGIN
     SELECT * FROM istCashReceipt WHERE cashrec_UniId = SCOPE_IDENTITY();
 END
 GO
+
+CREATE TABLE istInsurance (
+    ins_UniId int IDENTITY(1,1) PRIMARY KEY,
+    ins_SysActive bit NOT NULL DEFAULT 1,
+    ins_insprod_UniId int NOT NULL,
+    ins_subprod_UniId int NOT NULL DEFAULT 0,
+    ins_ClientName nvarchar(100) NOT NULL,
+    ins_ClientMotherName nvarchar(100) NOT NULL DEFAULT '',
+    ins_ClientDateOfBirth datetime NULL,
+    ins_ClientTAXNumber nvarchar(20) NOT NULL DEFAULT '',
+    ins_clientcountry_UniId int NOT NULL,
+    ins_ClientCity nvarchar(50) NOT NULL DEFAULT '',
+    ins_ClientPostCode nvarchar(10) NOT NULL DEFAULT '',
+    ins_ClientAddress nvarchar(100) NOT NULL DEFAULT '',
+    ins_ClientEmail nvarchar(100) NOT NULL DEFAULT '',
+    ins_CouponCode nvarchar(20) NOT NULL DEFAULT '',
+    ins_DateFrom datetime NOT NULL,
+    ins_DateTo datetime NOT NULL,
+    ins_PriceBase decimal(12,2) NOT NULL DEFAULT 0,
+    ins_BookingDate datetime NULL,
+    ins_PolicyNumber nvarchar(50) NULL,
+    ins_PolicyPdf varbinary(max) NULL,
+    ins_CoverPdf varbinary(max) NULL
+)
+GO
+
+CREATE TABLE istInsuranceDetail (
+    insdet_UniId int IDENTITY(1,1) PRIMARY KEY,
+    insdet_ins_UniId int NOT NULL,
+    insdet_Name nvarchar(100) NOT NULL,
+    insdet_MotherName nvarchar(100) NOT NULL DEFAULT '',
+    insdet_DateOfBirth datetime NULL,
+    insdet_Nationality nvarchar(50) NOT NULL DEFAULT '',
+    insdet_PassportType int NOT NULL DEFAULT 1,
+    insdet_PassportNumber nvarchar(20) NOT NULL DEFAULT '',
+    insdet_country_UniId int NOT NULL,
+    insdet_City nvarchar(50) NOT NULL DEFAULT '',
+    insdet_Address nvarchar(100) NOT NULL DEFAULT '',
+    insdet_PostCode nvarchar(10) NOT NULL DEFAULT '',
+    insdet_Car bit NOT NULL DEFAULT 0,
+    insdet_CarPlate nvarchar(10) NOT NULL DEFAULT '',
+    insdet_TrafficPutDate nvarchar(10) NOT NULL DEFAULT ''
+)
+GO
+
+-- The additions (Enums.Insurance.ObtevioAddition) offered with an insurance, and whether chosen.
+CREATE TABLE istInsuranceAddition (
+    insadd_ins_UniId int NOT NULL,
+    insadd_UniId int NOT NULL,
+    selected bit NOT NULL DEFAULT 0
+)
+GO

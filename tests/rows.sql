@@ -6,7 +6,7 @@ INSERT INTO istClient (client_Name, client_trag_UniId, client_Organizer, client_
 INSERT INTO istUser (user_Name, user_office_TechId, user_SysActive) VALUES ('webimport', 3, 1);
 INSERT INTO istCenter (center_Name, center_trag_UniId, center_ImportUser_TechId, center_IndividualCatalogCode, center_InsuranceSending, center_SysActive) VALUES ('Kozpont', 1, 1, 'EGY', 1, 1);
 INSERT INTO istCenterSettings (center_AdvancementPercent, center_AdvancementDateDifference, center_GeneralProfit) VALUES (30, 45, 12.5);
-INSERT INTO istCenterInsuranceSending (center_ObtevioID, center_ObtevioWSUsername, center_ObtevioWSPassword, center_ObtevioWSIsTest, center_ObtevioWSClientCode) VALUES ('ALK-77', 'irodauser', 'jelszo', 1, 'P-12');
+INSERT INTO istCenterInsuranceSending (center_ObtevioID, center_ObtevioWSUsername, center_ObtevioWSPassword, center_ObtevioWSIsTest, center_ObtevioWSClientCode) VALUES ('7701', 'irodauser', 'jelszo', 1, 'P-12');
 INSERT INTO istCurrency (curr_Name, curr_SysActive) VALUES ('HUF', 1);
 INSERT INTO istCurrency (curr_Name, curr_SysActive) VALUES ('EUR', 1);
 INSERT INTO istCurrency (curr_Name, curr_SysActive) VALUES ('USD', 1);
@@ -21,3 +21,10 @@ INSERT INTO istInsuranceProduct (insprod_insco_TechId, insprod_Name, insprod_Del
 INSERT INTO istInsuranceProduct (insprod_insco_TechId, insprod_Name, insprod_DeliveryCode, insprod_Cancellation) VALUES (46, 'Útlemondási biztosítás', 21, 1);
 INSERT INTO istCashRegister (cashreg_Name, cashreg_curr_UniId, cashreg_Web, cashreg_InOut) VALUES ('Webes pénztár HUF', 1, 1, 1);
 INSERT INTO istCashRegister (cashreg_Name, cashreg_curr_UniId, cashreg_Web, cashreg_InOut) VALUES ('Webes pénztár EUR', 2, 1, 1);
+INSERT INTO istInsurance (ins_insprod_UniId, ins_subprod_UniId, ins_ClientName, ins_ClientMotherName, ins_ClientDateOfBirth, ins_clientcountry_UniId, ins_ClientCity, ins_ClientPostCode, ins_ClientAddress, ins_ClientEmail, ins_DateFrom, ins_DateTo, ins_PriceBase) VALUES (1, 3, 'Kiss Anna', 'Nagy Mária', '1980-02-03', 1, 'Budapest', '1111', 'Fő utca 1.', 'anna@example.hu', '2024-07-01', '2024-07-08', 0);
+INSERT INTO istInsuranceDetail (insdet_ins_UniId, insdet_Name, insdet_MotherName, insdet_DateOfBirth, insdet_Nationality, insdet_PassportNumber, insdet_country_UniId, insdet_City, insdet_Address, insdet_PostCode) VALUES (1, 'Kiss Anna', 'Nagy Mária', '1980-02-03', 'magyar', 'AB123456', 1, 'Budapest', 'Fő utca 1.', '1111');
+INSERT INTO istInsuranceDetail (insdet_ins_UniId, insdet_Name, insdet_MotherName, insdet_DateOfBirth, insdet_Nationality, insdet_PassportNumber, insdet_country_UniId, insdet_City, insdet_Address, insdet_PostCode) VALUES (1, 'Kiss Béla', 'Tóth Éva', '1978-11-20', 'magyar', 'AB654321', 1, 'Budapest', 'Fő utca 1.', '1111');
+INSERT INTO istInsuranceAddition (insadd_ins_UniId, insadd_UniId, selected) VALUES (1, 1, 1);
+INSERT INTO istInsuranceAddition (insadd_ins_UniId, insadd_UniId, selected) VALUES (1, 2, 0);
+INSERT INTO istInsurance (ins_insprod_UniId, ins_subprod_UniId, ins_ClientName, ins_clientcountry_UniId, ins_DateFrom, ins_DateTo, ins_PriceBase, ins_BookingDate) VALUES (2, 0, 'Szabó Péter', 1, '2024-08-10', '2024-08-17', 150000, '2024-03-01');
+INSERT INTO istInsuranceDetail (insdet_ins_UniId, insdet_Name, insdet_country_UniId) VALUES (2, 'Szabó Péter', 1);

@@ -10,6 +10,12 @@ Public Class ObtevioPolicySender : Inherits AbstractModel
     Private obtevioClientCode As String = ""
     Private testUrl As String = "https://www.assistravel.hu/cgi-bin/ObtevioUtasWs/soap/IObtevioUtas"
     Private liveUrl As String = "https://www.assistravel.hu/cgi-bin/ObtevioUtasLiveWs/soap/IObtevioUtas"
+    ''' <summary>
+    ''' A program's ObtevioUrl setting, where it has one, points the client at another address. It is
+    ''' read before any client exists, since under Mono the first web service client replaces the
+    ''' configuration that ConfigurationManager reads.
+    ''' </summary>
+    Private Shared ReadOnly configuredUrl As String = System.Configuration.ConfigurationManager.AppSettings("ObtevioUrl")
 
     Public Sub New(ByVal conn As SqlClient.SqlConnection)
         MyBase.New(conn)
@@ -29,6 +35,9 @@ Public Class ObtevioPolicySender : Inherits AbstractModel
             aegonservice.Url = testUrl
         Else
             aegonservice.Url = liveUrl
+        End If
+        If Not String.IsNullOrEmpty(configuredUrl) Then
+            aegonservice.Url = configuredUrl
         End If
 
         System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Ssl3 Or Net.SecurityProtocolType.Tls

@@ -1,5 +1,8 @@
 Imports System.Data.SqlClient
 
+' The tests share Globals.DefaultConnection, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Globals against the database stand-in that run-tests.sh starts.
 ''' </summary>
