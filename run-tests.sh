@@ -11,6 +11,7 @@ python3 stubs/website/website.py 14331 "$work/web" &
 python3 stubs/insurer/insurer.py 14332 &
 export BACKEND_TEST_DB="Server=127.0.0.1,14330;User ID=test;Password=test;Encrypt=False"
 export BACKEND_TEST_WEB="http://127.0.0.1:14331"
+export BACKEND_TEST_WEB_FOLDER="$work/web"
 for port in 14330 14331 14332; do
   for i in $(seq 50); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
 done
