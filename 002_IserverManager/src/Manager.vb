@@ -210,6 +210,10 @@ Public Class Manager
     End Sub
 
     Private Sub EventLog1_EntryWritten(ByVal sender As Object, ByVal e As System.Diagnostics.EntryWrittenEventArgs) Handles EventLog1.EntryWritten
+        If Me.InvokeRequired Then
+            Me.Invoke(New EntryWrittenEventHandler(AddressOf EventLog1_EntryWritten), sender, e)
+            Return
+        End If
         PutLogEntry(e.Entry, True)
     End Sub
 
@@ -266,8 +270,8 @@ Public Class Manager
             Me.EventLog1.EnableRaisingEvents = True
             Me.EventLog1.Log = Me.m_ServiceSettings.Log
             Me.EventLog1.Source = Me.m_ServiceSettings.Source
-            ' EntryWritten is raised on the UI thread through this form, so PutLogEntry can touch
-            ' the ListViews directly.
+            ' On .NET Framework EntryWritten is raised on the UI thread through this form, so
+            ' PutLogEntry can touch the ListViews directly.
             Me.EventLog1.SynchronizingObject = Me
             Me.EventLog1.EndInit()
         Catch ex As NullReferenceException

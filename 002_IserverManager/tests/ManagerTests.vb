@@ -61,6 +61,32 @@ Public Class ManagerTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Another thread writes the entries, as the service does, while the form's thread pumps messages.
+    ''' </summary>
+    <Fact>
+    Public Sub ShownManagerFollowsItsLogLive()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Entries()
+        Using form As New Manager
+            form.Show()
+            Threading.Tasks.Task.Run(Sub()
+                                         For i As Integer = 1 To 60
+                                             EventLog.WriteEntry("ManagerTestsSource", "SubmitJob(): job enqueued: id=" & i & "; type=T; msg=")
+                                             EventLog.WriteEntry("ManagerTestsSource", "live entry " & i)
+                                             Threading.Thread.Sleep(10)
+                                         Next
+                                     End Sub)
+            Dim giveUp As DateTime = DateTime.Now.AddSeconds(10)
+            While DateTime.Now < giveUp AndAlso Not (form.LogLV.Items.Count > 0 AndAlso form.LogLV.Items(0).SubItems(1).Text = "live entry 60")
+                Application.DoEvents()
+                Threading.Thread.Sleep(5)
+            End While
+            Assert.Equal("live entry 60", form.LogLV.Items(0).SubItems(1).Text)
+            Assert.Equal(60, form.JobLV.Items.Count)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub LogKeepsTheNewestTenThousandRows()
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
