@@ -17,4 +17,4 @@ for port in 14330 14331 14332; do
 done
 
 export MONO_EVENTLOG_TYPE="local:$work/eventlog"
-xvfb-run -a dotnet test Backend.slnx --blame-hang-timeout 5m --blame-hang-dump-type none
+xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" dotnet test Backend.slnx --blame-hang-timeout 5m --blame-hang-dump-type none
