@@ -40,7 +40,7 @@ Public Class ObtevioPolicySender : Inherits AbstractModel
             aegonservice.Url = configuredUrl
         End If
 
-        System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Ssl3 Or Net.SecurityProtocolType.Tls
+        System.Net.ServicePointManager.SecurityProtocol = Net.SecurityProtocolType.Tls12
     End Sub
 
     Public Function TestWS() As Boolean

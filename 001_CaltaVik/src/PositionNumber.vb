@@ -43,15 +43,16 @@ Public Class PositionNumber
                     PositionNumberString &= res_DateFrom.Year.ToString.Substring(2, 2) & CStr(IIf(res_DateFrom.Month.ToString.Length = 1, "0", "")) & res_DateFrom.Month.ToString & CStr(IIf(res_DateFrom.Day.ToString.Length = 1, "0", "")) & res_DateFrom.Day.ToString & "-"
 
                 Case CaltaVik.Enums.PositionNumberOptions.ReservationDateTo ' Res_DateTo
-                    ' No trailing dash here; the end trimming below removes the dash left by
-                    ' whichever part comes last.
-                    PositionNumberString &= res_DateTo.Year.ToString.Substring(2, 2) & CStr(IIf(res_DateTo.Month.ToString.Length = 1, "0", "")) & res_DateTo.Month.ToString & CStr(IIf(res_DateTo.Day.ToString.Length = 1, "0", "")) & res_DateTo.Day.ToString
+                    ' The end trimming below removes the dash left by whichever part comes last.
+                    PositionNumberString &= res_DateTo.Year.ToString.Substring(2, 2) & CStr(IIf(res_DateTo.Month.ToString.Length = 1, "0", "")) & res_DateTo.Month.ToString & CStr(IIf(res_DateTo.Day.ToString.Length = 1, "0", "")) & res_DateTo.Day.ToString & "-"
 
             End Select
 
         Next
-        ' Collapses the dashes doubled where an empty part was appended.
-        PositionNumberString = PositionNumberString.ToString.Replace("--", "-")
+        ' Collapses the dashes doubled where empty parts were appended, however many in a row.
+        Do While PositionNumberString.Contains("--")
+            PositionNumberString = PositionNumberString.ToString.Replace("--", "-")
+        Loop
         ' At least one option row must yield text, since the first and last character are read
         ' here.
         If PositionNumberString.ToString.Substring(0, 1) = "-" Then

@@ -64,9 +64,9 @@ Public Class Properties
             If Not (Line.StartsWith("#")) AndAlso Line.IndexOf("=") >= 0 Then
                 ' split between key/value 
                 PropertyName = Line.Split(New String() {"="}, StringSplitOptions.None)(0).Trim()
-                ' Only the text between the first and second "=" is kept as the value. A repeated
+                ' Everything after the first "=" is the value, so it may hold "=" itself. A repeated
                 ' name is not replaced: NameValueCollection joins its values with commas.
-                PropertyValue = Line.Split(New String() {"="}, StringSplitOptions.None)(1).Trim()
+                PropertyValue = Line.Substring(Line.IndexOf("=") + 1).Trim()
                 PropertyName = PropertyName.Trim(" ")
                 PropertyName = PropertyName.Trim(vbTab)
                 ' add the item to our collection

@@ -50,6 +50,7 @@ Public Class InsuranceTests
     <Fact>
     Public Sub TestWSAnswersOnlyWhenTheServiceDoes()
         Dim sender As New ObtevioPolicySender(conn)
+        Assert.Equal(Net.SecurityProtocolType.Tls12, Net.ServicePointManager.SecurityProtocol)
         Assert.True(sender.TestWS())
 
         Dim client As Object = GetType(ObtevioPolicySender).GetField("aegonservice", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(sender)

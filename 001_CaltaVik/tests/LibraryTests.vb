@@ -40,6 +40,7 @@ Public Class LibraryTests
             Dim written As New Properties
             written.Add("host", "db.local")
             written.Add("port", "1433")
+            written.Add("connection", "Server=db.local;Database=backend")
             written.WriteToFile(path)
             IO.File.AppendAllText(path, "# host=commented" & Environment.NewLine & "no separator here" & Environment.NewLine & "  name  =  spaced value  " & Environment.NewLine)
 
@@ -48,6 +49,7 @@ Public Class LibraryTests
             read.ReadFromFile(path)
             Assert.Equal("db.local", read("host"))
             Assert.Equal("1433", read("port"))
+            Assert.Equal("Server=db.local;Database=backend", read("connection"))
             Assert.Equal("spaced value", read("name"))
             Assert.Null(read("stale"))
             Assert.Null(read("no separator here"))
