@@ -29,14 +29,14 @@ namespace ReservationInterface
         /// NOT LIKE '' keeps rows with an empty web id from matching.
         /// </summary>
         private const string SQL_SELECT_RESERVATION = "SELECT res_TechId FROM istReservation " +
-            "WHERE res_SysActive = 1 AND res_WebReservationId NOT LIKE '' AND res_WebReservationId LIKE '@WebReservationId' ";
+            "WHERE res_SysActive = 1 AND res_WebReservationId NOT LIKE '' AND res_WebReservationId = '@WebReservationId' ";
 
         /// <summary>
         /// Counts receipts already stored under the same web id, which is used to reject a second
         /// import.
         /// </summary>
         private const string SQL_SELECT_CASHREC_BY_WEBID = "SELECT COUNT(*) FROM istCashReceipt " +
-            "WHERE cashrec_WebCashReceiptId NOT LIKE '' AND cashrec_WebCashReceiptId LIKE '@WebCashReceiptId'";
+            "WHERE cashrec_WebCashReceiptId NOT LIKE '' AND cashrec_WebCashReceiptId = '@WebCashReceiptId'";
 
         public CashReceiptModel(SqlConnection conn, CashReceiptDS crds)
             : base(conn)

@@ -241,7 +241,7 @@ namespace ReservationInterface
 			string source = clientaddress;
 
 			int startPos = source.IndexOf(beginstr) > -1 ? source.IndexOf(beginstr) + beginstr.Length : 0;
-			int toPos = source.IndexOf(endstr) > -1 ? source.IndexOf(endstr) : source.Length;
+			int toPos = source.IndexOf(endstr, startPos) > -1 ? source.IndexOf(endstr, startPos) : source.Length;
 			int length = toPos - startPos;
 			return source.Substring(startPos, length).Trim();
 		}
@@ -345,7 +345,7 @@ namespace ReservationInterface
 		{
 			foreach(AbstractModel child in Children.Keys)
 			{
-				foreach(DataRow dr in child.Table.Rows)
+				foreach(DataRow dr in child.Table.Select())
 				{
 					dr.Delete();
 				}

@@ -18,7 +18,7 @@ namespace ReservationInterface
         private const string RESERVATION_ID_DBFIELDNAME = "res_WebReservationId";
         private const string RESERVATION_ID_XMLFIELDNAME = "Web_Record_ID";
 
-        private const string SQL_SELECT_RESERVATION_BY_WEB = @"SELECT res_TechId FROM istReservation WHERE res_SysActive = 1 AND res_resstat_UniId <> 6 AND res_WebReservationId LIKE '@webid'";
+        private const string SQL_SELECT_RESERVATION_BY_WEB = @"SELECT res_TechId FROM istReservation WHERE res_SysActive = 1 AND res_resstat_UniId <> 6 AND res_WebReservationId = '@webid'";
 
 		private string _xml;
 		private ResModel _rm;
@@ -168,11 +168,12 @@ namespace ReservationInterface
 
         /// <summary>
         /// Builds a returnmessage document whose children come from the first istReservation row.
-        /// The row must exist, or Rows[0] throws.
+        /// A case that failed before it had a row is answered with those children left empty.
         /// </summary>
         private string BuildReturnXML(ReservationDS resds, string message, DateTime lastexportdate)
         {
             XmlDocument xmldoc = new XmlDocument();
+            DataRow resrow = resds.istReservation.Rows.Count > 0 ? resds.istReservation.Rows[0] : null;
 
             // get ROOTNAME, and create root node from rootname
             String rootname = "returnmessage";
@@ -185,14 +186,14 @@ namespace ReservationInterface
 
             // build return message from ReservationDS
             AppendElement(xmldoc, rootname, "Date", lastexportdate.ToString(XmlParserBase.XMLDATETIMEFORMAT_WRITE));
-            // Convert.ToString turns DBNull into an empty string, so columns that are not filled
-            // yet give empty elements rather than errors.
-            AppendElement(xmldoc, rootname, "Reservation_System_ID", Convert.ToString(resds.istReservation.Rows[0]["_Reservation_System_ID"]));
-            AppendElement(xmldoc, rootname, "Web_Reservation_Number", Convert.ToString(resds.istReservation.Rows[0]["res_WebReservationNumber"]));
-            AppendElement(xmldoc, rootname, RESERVATION_ID_XMLFIELDNAME, Convert.ToString(resds.istReservation.Rows[0][RESERVATION_ID_DBFIELDNAME]));
-            AppendElement(xmldoc, rootname, "NU3_Reservation_Number", Convert.ToString(resds.istReservation.Rows[0]["res_Number"]));
-            AppendElement(xmldoc, rootname, "NU3_Reservation_Version", Convert.ToString(resds.istReservation.Rows[0]["res_SubNumber"]));
-            AppendElement(xmldoc, rootname, "NU3_Record_ID", Convert.ToString(resds.istReservation.Rows[0]["res_UniId"]));
+            // Convert.ToString turns DBNull and null into an empty string, so columns that are not
+            // filled yet, or a missing row, give empty elements rather than errors.
+            AppendElement(xmldoc, rootname, "Reservation_System_ID", Convert.ToString(resrow?["_Reservation_System_ID"]));
+            AppendElement(xmldoc, rootname, "Web_Reservation_Number", Convert.ToString(resrow?["res_WebReservationNumber"]));
+            AppendElement(xmldoc, rootname, RESERVATION_ID_XMLFIELDNAME, Convert.ToString(resrow?[RESERVATION_ID_DBFIELDNAME]));
+            AppendElement(xmldoc, rootname, "NU3_Reservation_Number", Convert.ToString(resrow?["res_Number"]));
+            AppendElement(xmldoc, rootname, "NU3_Reservation_Version", Convert.ToString(resrow?["res_SubNumber"]));
+            AppendElement(xmldoc, rootname, "NU3_Record_ID", Convert.ToString(resrow?["res_UniId"]));
             // Status is "1" when message is empty and "2" otherwise.
             AppendElement(xmldoc, rootname, "Status", message == "" ? "1" : "2");
             AppendElement(xmldoc, rootname, "Message", message);

@@ -115,6 +115,19 @@ public class ImportTests
         Assert.Equal(1, Count("istReservationDetail", "resdet_res_TechId", techId));
         Assert.Equal(1, Count("istReservationPassengerTurn", "respassturn_res_TechId", techId));
         Assert.Equal("1", (string)LastAnswer(webId).Element("Status"));
+
+        // A web id that the first one matches as a LIKE pattern is a reservation of its own, and a
+        // payment for it is linked to it. An address with a comma before the dash keeps its street.
+        string patternId = webId.Substring(0, 11) + "_";
+        Import(Document(patternId, Service("Szállás", "80000", "1", "1", "4"), Passenger("Kiss Anna")).Replace("1111 Budapest - Fő", "Budapest, XI. - Fő"));
+        Assert.Equal(90000m, Rows("SELECT * FROM istReservation WHERE res_WebReservationId = @value", webId).Rows.Cast<DataRow>().Single()["res_Price"]);
+        DataRow other = Rows("SELECT * FROM istReservation WHERE res_WebReservationId = @value", patternId).Rows.Cast<DataRow>().Single();
+        Assert.Equal("Fő utca 1", other["res_ClientAddress"]);
+        using (SqlConnection conn = new SqlConnection(Db))
+        {
+            new CashReceiptControl("<CashReceipts>" + Payment(patternId, patternId, "HUF") + "</CashReceipts>", conn, null).Import();
+        }
+        Assert.Equal(other["res_TechId"], Rows("SELECT * FROM istCashReceipt WHERE cashrec_WebCashReceiptId = @value", patternId).Rows.Cast<DataRow>().Single()["cashrec_res_TechId"]);
     }
 
     [Fact]
@@ -130,6 +143,12 @@ public class ImportTests
         Assert.Equal("2", (string)answer.Element("Status"));
         Assert.Contains("Empty services", (string)answer.Element("Message"));
         Assert.Equal(1, Rows("SELECT * FROM istLog WHERE log_EventId = 303 AND log_InstanceId2 = @value", "WEB-1/" + webId).Rows.Count);
+
+        // A case that fails before it has a reservation row is answered too, with no ids.
+        Import(Document(webId, Service("Szállás", "1", "1", "1", ""), "").Replace("<DateFrom>07/01/2024", "<DateFrom>2024-07-01"));
+        answer = LastAnswer("");
+        Assert.Equal("2", (string)answer.Element("Status"));
+        Assert.Contains("FormatException", (string)answer.Element("Message"));
     }
 
     static string Payment(string id, string reservation, string currency)
