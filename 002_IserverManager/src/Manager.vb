@@ -185,6 +185,7 @@ Public Class Manager
                     Me.NotifyIcon1.Icon = Me.pendingIcon
                     Me.NotifyIcon1.Text = "iServer Service Manager - Pending"
                 Case ServiceControllerStatus.Stopped
+                    Me.IconPanel.Icon = falseIcon
                     Me.NotifyIcon1.Icon = Me.stoppedIcon
                     Me.NotifyIcon1.Text = "iServer Service Manager - Stopped"
                     Me.UptimeTimer.Enabled = False
