@@ -1,5 +1,5 @@
 ''' <summary>
-''' Posizione alfadec nella griglia di gestione eventi con punto accumulo
+''' Builds a reservation's position number from the parts its option rows name, joined by dashes.
 ''' </summary>
 Public Class PositionNumber
 
@@ -51,15 +51,15 @@ Public Class PositionNumber
         Next
         ' Collapses the dashes doubled where empty parts were appended, however many in a row.
         Do While PositionNumberString.Contains("--")
-            PositionNumberString = PositionNumberString.ToString.Replace("--", "-")
+            PositionNumberString = PositionNumberString.Replace("--", "-")
         Loop
         ' At least one option row must yield text, since the first and last character are read
         ' here.
-        If PositionNumberString.ToString.Substring(0, 1) = "-" Then
-            PositionNumberString = PositionNumberString.ToString.Substring(1)
+        If PositionNumberString.Substring(0, 1) = "-" Then
+            PositionNumberString = PositionNumberString.Substring(1)
         End If
-        If PositionNumberString.ToString.Substring(PositionNumberString.ToString.Length - 1) = "-" Then
-            PositionNumberString = PositionNumberString.ToString.Substring(0, PositionNumberString.ToString.Length - 1)
+        If PositionNumberString.Substring(PositionNumberString.Length - 1) = "-" Then
+            PositionNumberString = PositionNumberString.Substring(0, PositionNumberString.Length - 1)
         End If
         Return PositionNumberString
 
