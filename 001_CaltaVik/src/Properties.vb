@@ -10,8 +10,7 @@ Public Class Properties
 
     ' initialize the collection object
     Public Sub New()
-        ' Add stores Item as the name and Key as the value. Remove and the indexer look up by that
-        ' name, and the indexer also accepts a numeric position.
+        ' Remove and the indexer look up by name, and the indexer also accepts a numeric position.
         Coll = New Specialized.NameValueCollection
     End Sub
 
@@ -25,9 +24,9 @@ Public Class Properties
 
 
     ' add an item to the collection
-    Public Sub Add(ByVal Item As String, ByVal Key As String)
-        ' add the item value and item name to the collection
-        Coll.Add(Item, Key)
+    Public Sub Add(ByVal Name As String, ByVal Value As String)
+        ' add the item name and item value to the collection
+        Coll.Add(Name, Value)
     End Sub
 
     ' remove an item from the collection
