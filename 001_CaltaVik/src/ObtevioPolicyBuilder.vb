@@ -77,7 +77,7 @@ Public Class ObtevioPolicyBuilder
 
         policy.EMail = insurance.Item("ins_ClientEmail")
         policy.KuponKod = insurance.Item("ins_CouponCode")
-        policy.BiztSzam = UInteger.Parse(insurancedetails.Rows.Count)
+        policy.BiztSzam = CUInt(insurancedetails.Rows.Count)
         policy.KockVisKezd = CDate(insurance.Item("ins_DateFrom")).ToString(OBTEVIO_DATEFORMAT)
         policy.KockVisVeg = CDate(insurance.Item("ins_DateTo")).ToString(OBTEVIO_DATEFORMAT)
         policy.PartnerKod = aegonclientcode
@@ -157,7 +157,7 @@ Public Class ObtevioPolicyBuilder
         If nu3insuranceproduct.Select("insprod_UniId = " & ins_insprod_UniId).Length > 0 Then
             Return UInteger.Parse(nu3insuranceproduct.Select("insprod_UniId = " & ins_insprod_UniId)(0).Item("insprod_DeliveryCode"))
         Else
-            Return UInteger.Parse("0")
+            Return 0
         End If
     End Function
 

@@ -67,7 +67,7 @@ Public Class ObtevioPolicySender : Inherits AbstractModel
         If sendingtype = CaltaVik.ObtevioSendingType.Elozetes Then
 
             Dim eredmeny As CaltaVik.ObtevioWS.Eredmeny = aegonservice.Elozetes(policy)
-            policyResponse.BiztDij = Decimal.Parse(eredmeny.BiztDij.ToString)
+            policyResponse.BiztDij = eredmeny.BiztDij
             policyResponse.Kedvezmeny = eredmeny.Kedvezmeny
             policyResponse.Hiba = eredmeny.Hiba
 
