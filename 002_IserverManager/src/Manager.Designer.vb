@@ -53,7 +53,7 @@ Partial Class Manager
         Me.Quit_MenuItem = New System.Windows.Forms.MenuItem
         Me.Splitter1 = New System.Windows.Forms.Splitter
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
-        Me.FIleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StartServiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.StopServiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.KillServiceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -285,19 +285,19 @@ Partial Class Manager
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FIleToolStripMenuItem, Me.NézetToolStripMenuItem, Me.ParancsokToolStripMenuItem, Me.KisMeretToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.NézetToolStripMenuItem, Me.ParancsokToolStripMenuItem, Me.KisMeretToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(866, 24)
         Me.MenuStrip1.TabIndex = 30
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'FIleToolStripMenuItem
+        'FileToolStripMenuItem
         '
-        Me.FIleToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StartServiceToolStripMenuItem, Me.StopServiceToolStripMenuItem, Me.KillServiceToolStripMenuItem, Me.ToolStripMenuItem1, Me.ExitServiceToolStripMenuItem})
-        Me.FIleToolStripMenuItem.Name = "FIleToolStripMenuItem"
-        Me.FIleToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.FIleToolStripMenuItem.Text = "File"
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StartServiceToolStripMenuItem, Me.StopServiceToolStripMenuItem, Me.KillServiceToolStripMenuItem, Me.ToolStripMenuItem1, Me.ExitServiceToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = "File"
         '
         'StartServiceToolStripMenuItem
         '
@@ -464,7 +464,7 @@ Partial Class Manager
     Private WithEvents pnlServiceNameLabel As System.Windows.Forms.StatusBarPanel
     Private WithEvents sc As System.ServiceProcess.ServiceController
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents FIleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NézetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ParancsokToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KisMeretToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

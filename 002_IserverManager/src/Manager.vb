@@ -336,7 +336,7 @@ Public Class Manager
     '------------------ Custom Commands -----------------
     '----------------------------------------------------
 
-    Private Sub Csak50_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Csak500.Click
+    Private Sub Csak500_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Csak500.Click
         ' The check mark is toggled here and then the whole log is reloaded.
         Csak500.Checked = Not Csak500.Checked
         LoadLogEntries()
