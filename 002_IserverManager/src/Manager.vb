@@ -221,8 +221,7 @@ Public Class Manager
     Private Sub UptimeTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UptimeTimer.Tick
         ' startTime comes from the last start marker seen. If none was loaded, it is still
         ' DateTime.MinValue and the span counts from year 1.
-        Dim tmpSpan As System.TimeSpan = DateTime.Now.Subtract(startTime)
-        Me.UpTimePanel.Text = "Uptime: " + CalculateUptime(tmpSpan)
+        Me.UpTimePanel.Text = "Uptime: " + CalculateUptime(DateTime.Now.Subtract(startTime))
     End Sub
 
     Private Sub Restore_MenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Restore_MenuItem.Click
