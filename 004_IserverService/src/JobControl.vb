@@ -21,8 +21,8 @@ Public Class JobControl
     Private CenterRow As DataRow
 
     '------------------------------------------------------------------------------------------
-    Public Sub New(ByVal l As AgentLogger, ByVal center As DataRow)
-        logger = l
+    Public Sub New(ByVal logger As AgentLogger, ByVal center As DataRow)
+        Me.logger = logger
         CenterRow = center
     End Sub
 
