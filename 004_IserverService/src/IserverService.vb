@@ -13,7 +13,7 @@ Public Class IserverService
     Inherits ServiceBase
 
     Private logger As New AgentLogger
-    Private eventLog As New EventLog(AgentLogger.LOG_NAME, ".", AgentLogger.SOURCE_NAME)
+    Private serviceEventLog As New EventLog(AgentLogger.LOG_NAME, ".", AgentLogger.SOURCE_NAME)
     Private jobs As JobControl
     Private WithEvents cycleTimer As Timers.Timer
     Private connectionString As String
@@ -111,10 +111,10 @@ Public Class IserverService
         Dim exportDate As DateTime = lastExportDate
         Using conn As New SqlConnection(connectionString)
             Dim reservations As String = New CaltaVik.WebClientForXml(webReservationUrl).Send(request, New StringDictionary)
-            Dim control As New ReservationInterface.WebReservationControl(reservations, conn, webAnswerUrl, eventLog)
+            Dim control As New ReservationInterface.WebReservationControl(reservations, conn, webAnswerUrl, serviceEventLog)
             control.Import(exportDate)
             Dim payments As String = New CaltaVik.WebClientForXml(webPaymentUrl).Send(request, New StringDictionary)
-            Dim paymentControl As New ReservationInterface.CashReceiptControl(payments, conn, eventLog)
+            Dim paymentControl As New ReservationInterface.CashReceiptControl(payments, conn, serviceEventLog)
             paymentControl.Import()
         End Using
         lastExportDate = exportDate
