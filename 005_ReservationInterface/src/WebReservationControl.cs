@@ -11,7 +11,7 @@ using CaltaVik;
 namespace ReservationInterface
 {
 	/// <summary>
-	/// Summary description for ReservationControl.
+	/// Imports the web site's reservation document and answers each of its business cases.
 	/// </summary>
 	public class WebReservationControl : AbstractControl
 	{
@@ -113,17 +113,17 @@ namespace ReservationInterface
 					ResModel.Init();
 
 					// check if reservation is already in DB
-					int spaceid = GetReservationNu3TechId(businesscasenode[RESERVATION_ID_XMLFIELDNAME].InnerText);
+					int restechid = GetReservationNu3TechId(businesscasenode[RESERVATION_ID_XMLFIELDNAME].InnerText);
 
 					// Must be reset on every pass, otherwise the previous case's value would leak
 					// into the parser and the log entry.
 					isexistingreservation = false;
 				
-					if (spaceid != -1)
+					if (restechid != -1)
 					{
 						// The stored reservation is loaded first, and its children are then
 						// dropped so the XML can rebuild them in full.
-						ResModel.LoadReservation(spaceid);
+						ResModel.LoadReservation(restechid);
 
 						isexistingreservation = true;
 
