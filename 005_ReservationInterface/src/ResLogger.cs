@@ -29,7 +29,7 @@ namespace ReservationInterface
                 webid = resrow["res_WebReservationId"].ToString();
             }
 
-            if (eventtype == ReservationInterfaceEventType.NewReservationFromWebIntecgration || eventtype == ReservationInterfaceEventType.ModifyReservationFromWebIntecgration)
+            if (eventtype == ReservationInterfaceEventType.NewReservationFromWebIntegration || eventtype == ReservationInterfaceEventType.ModifyReservationFromWebIntegration)
             {
                 logicaltable = number;
             }

@@ -5,8 +5,8 @@ namespace ReservationInterface
     /// </summary>
     public enum ReservationInterfaceEventType
     {
-        NewReservationFromWebIntecgration = 301,
-        ModifyReservationFromWebIntecgration = 302,
+        NewReservationFromWebIntegration = 301,
+        ModifyReservationFromWebIntegration = 302,
         ReservationError = 303,
         CashReceiptImportSuccess = 311,
         CashReceiptImportError = 312,

@@ -149,9 +149,9 @@ namespace ReservationInterface
                     // An empty message makes BuildReturnXML report Status 1 (success).
                     SendReturnMessage(resds, "", lastexportdate);
 
-					ResLogger.Log((ReservationInterfaceEventType)((isexistingreservation
-						? ReservationInterfaceEventType.ModifyReservationFromWebIntecgration
-						: ReservationInterfaceEventType.NewReservationFromWebIntecgration)),
+					ResLogger.Log(isexistingreservation
+						? ReservationInterfaceEventType.ModifyReservationFromWebIntegration
+						: ReservationInterfaceEventType.NewReservationFromWebIntegration,
 						resds.istReservation, null, this._elog);
 
 				}
