@@ -24,12 +24,12 @@ namespace ReservationInterface
         /// </summary>
         private bool _ismodify = false;
 
-        public ResXmlParser(ReservationDS resds, bool _mod)
+        public ResXmlParser(ReservationDS resds, bool ismodify)
         {
             _restable = resds.istReservation;
             _resdetparser = new ResDetXmlParser(resds);
             _respassparser = new ResPassXmlParser(resds);
-            _ismodify = _mod;
+            _ismodify = ismodify;
         }
 
         public DateTime ParseXml(String xml)
