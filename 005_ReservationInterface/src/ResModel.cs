@@ -43,7 +43,6 @@ namespace ReservationInterface
 		private const string TRAGUNIID_NOT_EXISTS				= "A megadott @tatype irodaazonosító nem létezik a partnernyilvántartásban";
 		private const string TRAG_UNIID_IS_EMPTY				= "Üres irodaazonosító";
 
-		// Consts
 		#endregion
 		public enum TravelAgencyType
 		{
@@ -80,9 +79,8 @@ namespace ReservationInterface
 		/// </summary>
 		private string GetTragUIDForPositionNumber()
 		{
-			int traguniid = defaultTragUniId;
 			DataTable table = new DataTable();
-			Globals.ExecuteReader(SQL_GETTRAGUID.Replace("@trag_UniId", Convert.ToString(traguniid)), Connection, table, true);
+			Globals.ExecuteReader(SQL_GETTRAGUID.Replace("@trag_UniId", Convert.ToString(defaultTragUniId)), Connection, table, true);
 			if (table.Rows.Count > 0)
 			{
 				if ((string)table.Rows[0]["trag_UID"] != "")
@@ -238,12 +236,10 @@ namespace ReservationInterface
 		/// <param name="clientaddress"></param>
 		private string GetClientAddress(string clientaddress, string beginstr, string endstr)
 		{
-			string source = clientaddress;
-
-			int startPos = source.IndexOf(beginstr) > -1 ? source.IndexOf(beginstr) + beginstr.Length : 0;
-			int toPos = source.IndexOf(endstr, startPos) > -1 ? source.IndexOf(endstr, startPos) : source.Length;
+			int startPos = clientaddress.IndexOf(beginstr) > -1 ? clientaddress.IndexOf(beginstr) + beginstr.Length : 0;
+			int toPos = clientaddress.IndexOf(endstr, startPos) > -1 ? clientaddress.IndexOf(endstr, startPos) : clientaddress.Length;
 			int length = toPos - startPos;
-			return source.Substring(startPos, length).Trim();
+			return clientaddress.Substring(startPos, length).Trim();
 		}
 
 		/// <summary>

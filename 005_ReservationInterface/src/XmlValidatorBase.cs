@@ -31,10 +31,8 @@ namespace ReservationInterface
             // create validator and namespace
             XmlValidator validator = new XmlValidator();
 
-            ArrayList validatormessages = new ArrayList();
-
             // do validation right the way
-            validatormessages = validator.ValidateXmlFromString(xml, schema_namespace, schema_uri);
+            ArrayList validatormessages = validator.ValidateXmlFromString(xml, schema_namespace, schema_uri);
 
             // if XML is not valid, raise exception
             if (validatormessages.Count > 0)
